@@ -81,6 +81,7 @@ Public Class fontselectorForm
             ' Building a Regular 30 pt font rejects families that cannot supply that style. With
             ' no selection, SelectedItem is Nothing and the same message is shown.
             testfont = New Font(AvailableFontsListBox.SelectedItem.ToString(), 30, FontStyle.Regular, GraphicsUnit.Point)
+            testfont.Dispose()
         Catch exc As Exception
             MessageBox.Show("Tyvärr kan detta teckensnitt inte användas", "Ordramar 3.1.1", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
