@@ -18,7 +18,7 @@ Public Class fontselectorForm
 
         'Add any initialization after the InitializeComponent() call
         Dim i, antal As Integer
-        Dim fontselection As String
+        Dim language As String
         Dim singlefont As FontFamily
         Dim installedFonts() As FontFamily
 
@@ -37,10 +37,10 @@ Public Class fontselectorForm
         Dim inputFile As StreamReader
         ' The relative path resolves against the current working directory.
         inputFile = File.OpenText("ordramar.ini")
-        fontselection = inputFile.ReadLine()
+        language = inputFile.ReadLine()
 
         ' Any first line other than exactly "English" gives Swedish texts.
-        If fontselection = "English" Then
+        If language = "English" Then
             setEnglishTexts()
         Else
             setSwedishTexts()
@@ -106,16 +106,16 @@ Public Class fontselectorForm
         Dim i As Integer
         Dim inputFile As StreamReader
         inputFile = File.OpenText("ordramar.ini")
-        Dim fontchoice As String
+        Dim language As String
         ' The language line is read and the reader closed before CreateText empties the file, so
         ' it survives the rewrite.
-        fontchoice = inputFile.ReadLine()
+        language = inputFile.ReadLine()
         inputFile.Close()
 
         Dim outputFile As StreamWriter
         outputFile = File.CreateText("ordramar.ini")
 
-        outputFile.WriteLine(fontchoice)
+        outputFile.WriteLine(language)
         ' File layout is the language, a count, then exactly that many font names, which the
         ' constructor reads back in that order.
         outputFile.WriteLine((CInt(SelectableFontsListBox.Items.Count)).ToString())
