@@ -118,7 +118,7 @@ Public Class fontselectorForm
         outputFile.WriteLine(language)
         ' File layout is the language, a count, then exactly that many font names, which the
         ' constructor reads back in that order.
-        outputFile.WriteLine((CInt(SelectableFontsListBox.Items.Count)).ToString())
+        outputFile.WriteLine(SelectableFontsListBox.Items.Count.ToString())
 
         For i = 0 To (SelectableFontsListBox.Items.Count - 1)
             outputFile.WriteLine(SelectableFontsListBox.Items(i))
